@@ -232,7 +232,7 @@ Class Form1
         End Select
         SaveFileDialog1.ShowDialog()
         If SaveFileDialog1.FileName = "" Then Exit Sub
-        Chg_Txt.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.PlainText)
+        My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, Chg_Txt.Text, False, System.Text.Encoding.GetEncoding(Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage))
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
