@@ -103,7 +103,7 @@ Class Form1
 
 
     Private Sub UNToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UNToolStripMenuItem.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         If OpenFileDialog1.FileName = Nothing Then Exit Sub
         NS.Text = "텍스트 읽는중"
         Org_Txt.Text = ""
@@ -123,7 +123,7 @@ Class Form1
 
     Private Sub ANSIToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ANSIToolStripMenuItem.Click
         Dim FNumb As Short
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         If OpenFileDialog1.FileName = Nothing Then Exit Sub
         NS.Text = "텍스트 읽는중"
         Org_Txt.Text = ""
@@ -230,7 +230,7 @@ Class Form1
             Case 1
                 SaveFileDialog1.Filter = "텍스트 파일(*.txt)|*.txt|암호화된 텍스트 파일(*.tet)|*.tet|모든 파일(*.*)|*.*"
         End Select
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         If SaveFileDialog1.FileName = "" Then Exit Sub
         My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, Chg_Txt.Text, False, System.Text.Encoding.GetEncoding(Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage))
     End Sub

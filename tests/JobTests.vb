@@ -9,15 +9,15 @@ Public Class JobTests
         Return form
     End Function
 
-    ' Runs click while a timer presses the default button of the innermost modal window; returns the first one's caption.
-    Private Function Answering(ByVal click As Action) As String
+    ' Runs click while a timer presses the default (or cancel) button of the innermost modal window; returns the first one's caption.
+    Private Function Answering(ByVal click As Action, Optional ByVal cancel As Boolean = False) As String
         Dim caption As String = Nothing
         Using timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick, Sub()
                                        Dim modal = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(open) open.Modal)
                                        If modal Is Nothing Then Exit Sub
                                        If caption Is Nothing Then caption = modal.Text
-                                       modal.AcceptButton.PerformClick()
+                                       If cancel Then modal.CancelButton.PerformClick() Else modal.AcceptButton.PerformClick()
                                    End Sub
             timer.Start()
             click()
@@ -120,6 +120,12 @@ Public Class JobTests
         Answering(AddressOf form.UNToolStripMenuItem.PerformClick)
         Assert.Equal("한글 유니코드", form.Org_Txt.Text)
         Assert.Equal("원본 : 7", form.ToolStripStatusLabel1.Text)
+        ' Cancelling either open keeps the edited text instead of reading the last file again.
+        form.Org_Txt.Text = "고친 글"
+        For Each open In {form.ANSIToolStripMenuItem, form.UNToolStripMenuItem}
+            Answering(AddressOf open.PerformClick, cancel:=True)
+            Assert.Equal("고친 글", form.Org_Txt.Text)
+        Next
     End Sub
 
     <Fact>
@@ -136,6 +142,10 @@ Public Class JobTests
         form.SaveFileDialog1.FileName = saved & ".txt"
         Answering(AddressOf form.저장ToolStripMenuItem.PerformClick)
         Assert.StartsWith("텍스트 파일", form.SaveFileDialog1.Filter)
+        Assert.Equal("평문 plain", File.ReadAllText(saved & ".txt", Encoding.GetEncoding(949)))
+        ' Cancelling a later save leaves the last saved file alone.
+        form.Chg_Txt.Text = ""
+        Answering(AddressOf form.저장ToolStripMenuItem.PerformClick, cancel:=True)
         Assert.Equal("평문 plain", File.ReadAllText(saved & ".txt", Encoding.GetEncoding(949)))
     End Sub
 
