@@ -9,7 +9,7 @@ Module EModule
         Dim result As String = Nothing
         Dim code As String
         Dim temp As String
-        Dim max As Single
+        Dim pattern As Single
         Dim cnt As Long
 
         Randomize()
@@ -33,27 +33,27 @@ Module EModule
                 Case 2 : temp = "0" + temp
             End Select
 
-            max = Int(Rnd() * 10)
+            pattern = Int(Rnd() * 10)
 
-            If max = 0 Then
+            If pattern = 0 Then
                 result = "0" & Len(temp) & Mid(temp, 2, 1) & Mid(temp, 3, 1) & Mid(temp, 4, 1) & Mid(temp, 1, 1)
-            ElseIf max = 1 Then
+            ElseIf pattern = 1 Then
                 result = "1" & Len(temp) & Mid(temp, 3, 1) & Mid(temp, 2, 1) & Mid(temp, 1, 1) & Mid(temp, 4, 1)
-            ElseIf max = 2 Then
+            ElseIf pattern = 2 Then
                 result = "2" & Len(temp) & Mid(temp, 4, 1) & Mid(temp, 1, 1) & Mid(temp, 3, 1) & Mid(temp, 2, 1)
-            ElseIf max = 3 Then
+            ElseIf pattern = 3 Then
                 result = "3" & Len(temp) & Mid(temp, 4, 1) & Mid(temp, 2, 1) & Mid(temp, 1, 1) & Mid(temp, 3, 1)
-            ElseIf max = 4 Then
+            ElseIf pattern = 4 Then
                 result = "4" & Len(temp) & Mid(temp, 3, 1) & Mid(temp, 1, 1) & Mid(temp, 4, 1) & Mid(temp, 2, 1)
-            ElseIf max = 5 Then
+            ElseIf pattern = 5 Then
                 result = "5" & Len(temp) & Mid(temp, 1, 1) & Mid(temp, 3, 1) & Mid(temp, 4, 1) & Mid(temp, 2, 1)
-            ElseIf max = 6 Then
+            ElseIf pattern = 6 Then
                 result = "6" & Len(temp) & Mid(temp, 2, 1) & Mid(temp, 3, 1) & Mid(temp, 1, 1) & Mid(temp, 4, 1)
-            ElseIf max = 7 Then
+            ElseIf pattern = 7 Then
                 result = "7" & Len(temp) & Mid(temp, 1, 1) & Mid(temp, 2, 1) & Mid(temp, 3, 1) & Mid(temp, 4, 1)
-            ElseIf max = 8 Then
+            ElseIf pattern = 8 Then
                 result = "8" & Len(temp) & Mid(temp, 3, 1) & Mid(temp, 4, 1) & Mid(temp, 2, 1) & Mid(temp, 1, 1)
-            ElseIf max = 9 Then
+            ElseIf pattern = 9 Then
                 result = "9" & Len(temp) & Mid(temp, 1, 1) & Mid(temp, 3, 1) & Mid(temp, 4, 1) & Mid(temp, 2, 1)
             End If
 
