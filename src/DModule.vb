@@ -6,13 +6,13 @@ Module DModule
         Dim eachVal As String
         Dim eachText As String = Nothing
 
-        Dim plCode As Long = Mid$(text, 3, Val(Mid$(text, 1, 2)))
+        Dim length As Long = Mid$(text, 3, Val(Mid$(text, 1, 2)))
         startValue = 2 + Val(Mid$(text, 1, 2)) + 2 + 1 + Val(Mid$(text, 2 + Val(Mid$(text, 1, 2)) + 2 + 1, 1)) + Val(Mid$(text, 2 + Val(Mid$(text, 1, 2)) + 2 + 1 + 1, Mid$(text, 2 + Val(Mid$(text, 1, 2)) + 2 + 1, 1)))
         ''전체 길이
 
         Dim sb As New System.Text.StringBuilder
 
-        For nowValue = 1 To plCode
+        For nowValue = 1 To length
             My.Application.DoEvents()
 
             startValue += 1
@@ -53,7 +53,7 @@ Module DModule
             End Select
             sb.Append(Chr(CInt(eachText)))
 
-            Form1.ProgressBar1.Value = CInt(nowValue * 100 \ plCode)
+            Form1.ProgressBar1.Value = CInt(nowValue * 100 \ length)
 
             startValue = startValue + 1 + CDbl(Mid$(text, startValue + 1, 1))
         Next
