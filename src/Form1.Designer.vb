@@ -25,7 +25,7 @@ Partial Class Form1
         Me.새글ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.열기ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ANSIToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.UNToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UnicodeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.저장ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.종료ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.편집ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -97,7 +97,7 @@ Partial Class Form1
         '
         '열기ToolStripMenuItem
         '
-        Me.열기ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ANSIToolStripMenuItem, Me.UNToolStripMenuItem})
+        Me.열기ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ANSIToolStripMenuItem, Me.UnicodeToolStripMenuItem})
         Me.열기ToolStripMenuItem.Name = "열기ToolStripMenuItem"
         Me.열기ToolStripMenuItem.Size = New System.Drawing.Size(128, 22)
         Me.열기ToolStripMenuItem.Text = "열기"
@@ -108,11 +108,11 @@ Partial Class Form1
         Me.ANSIToolStripMenuItem.Size = New System.Drawing.Size(124, 22)
         Me.ANSIToolStripMenuItem.Text = "ANSI"
         '
-        'UNToolStripMenuItem
+        'UnicodeToolStripMenuItem
         '
-        Me.UNToolStripMenuItem.Name = "UNToolStripMenuItem"
-        Me.UNToolStripMenuItem.Size = New System.Drawing.Size(124, 22)
-        Me.UNToolStripMenuItem.Text = "유니코드"
+        Me.UnicodeToolStripMenuItem.Name = "UnicodeToolStripMenuItem"
+        Me.UnicodeToolStripMenuItem.Size = New System.Drawing.Size(124, 22)
+        Me.UnicodeToolStripMenuItem.Text = "유니코드"
         '
         '저장ToolStripMenuItem
         '
@@ -496,7 +496,7 @@ Partial Class Form1
     Friend WithEvents Org_Txt As System.Windows.Forms.RichTextBox
     Friend WithEvents 설정ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ANSIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents UNToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UnicodeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 투명도ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BottomToolStripPanel As System.Windows.Forms.ToolStripPanel
     Friend WithEvents TopToolStripPanel As System.Windows.Forms.ToolStripPanel

@@ -102,7 +102,7 @@ Class Form1
     End Sub
 
 
-    Private Sub UNToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UNToolStripMenuItem.Click
+    Private Sub UnicodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnicodeToolStripMenuItem.Click
         If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         If OpenFileDialog1.FileName = Nothing Then Exit Sub
         NS.Text = "텍스트 읽는중"

@@ -117,12 +117,12 @@ Public Class JobTests
         Answering(AddressOf form.ANSIToolStripMenuItem.PerformClick)
         Assert.Equal("한글 ANSI", form.Org_Txt.Text)
         form.OpenFileDialog1.FileName = unicode
-        Answering(AddressOf form.UNToolStripMenuItem.PerformClick)
+        Answering(AddressOf form.UnicodeToolStripMenuItem.PerformClick)
         Assert.Equal("한글 유니코드", form.Org_Txt.Text)
         Assert.Equal("원본 : 7", form.ToolStripStatusLabel1.Text)
         ' Cancelling either open keeps the edited text instead of reading the last file again.
         form.Org_Txt.Text = "고친 글"
-        For Each open In {form.ANSIToolStripMenuItem, form.UNToolStripMenuItem}
+        For Each open In {form.ANSIToolStripMenuItem, form.UnicodeToolStripMenuItem}
             Answering(AddressOf open.PerformClick, cancel:=True)
             Assert.Equal("고친 글", form.Org_Txt.Text)
         Next
