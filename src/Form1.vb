@@ -92,8 +92,8 @@ Class Form1
         ToolStripStatusLabel2.Text = "변환 : 0"
         NState = 0 '작업 세팅
         NSOs.Text = My.Computer.Info.OSFullName
-        NSMemory.Text = "전체 메모리 : " & Int(CLng(My.Computer.Info.TotalPhysicalMemory) \ 1048576) & " MB"
-        NSAMemory.Text = "남은 메모리 : " & Int(CLng(My.Computer.Info.AvailablePhysicalMemory) \ 1048576) & " MB"
+        NSMemory.Text = "전체 메모리 : " & CLng(My.Computer.Info.TotalPhysicalMemory) \ 1048576 & " MB"
+        NSAMemory.Text = "남은 메모리 : " & CLng(My.Computer.Info.AvailablePhysicalMemory) \ 1048576 & " MB"
     End Sub
 
 
@@ -236,7 +236,7 @@ Class Form1
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        NSAMemory.Text = "남은 메모리 : " & Int(CLng(My.Computer.Info.AvailablePhysicalMemory) \ 1048576) & " MB"
+        NSAMemory.Text = "남은 메모리 : " & CLng(My.Computer.Info.AvailablePhysicalMemory) \ 1048576 & " MB"
     End Sub
 
     Private Sub MenuStrip1_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MenuStrip1.ItemClicked
