@@ -47,8 +47,8 @@ Partial Class Form1
         Me.LeftToolStripPanel = New System.Windows.Forms.ToolStripPanel()
         Me.ContentPanel = New System.Windows.Forms.ToolStripContentPanel()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
-        Me.ToolStripStatusLabel1 = New System.Windows.Forms.Label()
-        Me.ToolStripStatusLabel2 = New System.Windows.Forms.Label()
+        Me.Org_Count = New System.Windows.Forms.Label()
+        Me.Chg_Count = New System.Windows.Forms.Label()
         Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
         Me.NS = New System.Windows.Forms.Label()
         Me.PTime = New System.Windows.Forms.Label()
@@ -271,23 +271,23 @@ Partial Class Form1
         Me.StatusStrip1.TabIndex = 7
         Me.StatusStrip1.Text = "StatusStrip1"
         '
-        'ToolStripStatusLabel1
+        'Org_Count
         '
-        Me.ToolStripStatusLabel1.AutoSize = True
-        Me.ToolStripStatusLabel1.Location = New System.Drawing.Point(6, 517)
-        Me.ToolStripStatusLabel1.Name = "ToolStripStatusLabel1"
-        Me.ToolStripStatusLabel1.Size = New System.Drawing.Size(47, 12)
-        Me.ToolStripStatusLabel1.TabIndex = 11
-        Me.ToolStripStatusLabel1.Text = "원본 : 0"
+        Me.Org_Count.AutoSize = True
+        Me.Org_Count.Location = New System.Drawing.Point(6, 517)
+        Me.Org_Count.Name = "Org_Count"
+        Me.Org_Count.Size = New System.Drawing.Size(47, 12)
+        Me.Org_Count.TabIndex = 11
+        Me.Org_Count.Text = "원본 : 0"
         '
-        'ToolStripStatusLabel2
+        'Chg_Count
         '
-        Me.ToolStripStatusLabel2.AutoSize = True
-        Me.ToolStripStatusLabel2.Location = New System.Drawing.Point(160, 517)
-        Me.ToolStripStatusLabel2.Name = "ToolStripStatusLabel2"
-        Me.ToolStripStatusLabel2.Size = New System.Drawing.Size(47, 12)
-        Me.ToolStripStatusLabel2.TabIndex = 12
-        Me.ToolStripStatusLabel2.Text = "변환 : 0"
+        Me.Chg_Count.AutoSize = True
+        Me.Chg_Count.Location = New System.Drawing.Point(160, 517)
+        Me.Chg_Count.Name = "Chg_Count"
+        Me.Chg_Count.Size = New System.Drawing.Size(47, 12)
+        Me.Chg_Count.TabIndex = 12
+        Me.Chg_Count.Text = "변환 : 0"
         '
         'ProgressBar1
         '
@@ -458,8 +458,8 @@ Partial Class Form1
         Me.Controls.Add(Me.TGroup)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.ProgressBar1)
-        Me.Controls.Add(Me.ToolStripStatusLabel2)
-        Me.Controls.Add(Me.ToolStripStatusLabel1)
+        Me.Controls.Add(Me.Chg_Count)
+        Me.Controls.Add(Me.Org_Count)
         Me.Controls.Add(Me.Chg_Txt)
         Me.Controls.Add(Me.Org_Txt)
         Me.Controls.Add(Me.StatusStrip1)
@@ -504,8 +504,8 @@ Partial Class Form1
     Friend WithEvents LeftToolStripPanel As System.Windows.Forms.ToolStripPanel
     Friend WithEvents ContentPanel As System.Windows.Forms.ToolStripContentPanel
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
-    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.Label
-    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.Label
+    Friend WithEvents Org_Count As System.Windows.Forms.Label
+    Friend WithEvents Chg_Count As System.Windows.Forms.Label
     Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
     Friend WithEvents NS As System.Windows.Forms.Label
     Friend WithEvents UpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

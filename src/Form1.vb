@@ -27,8 +27,8 @@ Class Form1
         열기ToolStripMenuItem.Enabled = False
         저장ToolStripMenuItem.Enabled = False
         UpdateToolStripMenuItem.Enabled = False
-        ToolStripStatusLabel1.Text = "원본 : " & Len(Org_Txt.Text)
-        ToolStripStatusLabel2.Text = "변환 : 0"
+        Org_Count.Text = "원본 : " & Len(Org_Txt.Text)
+        Chg_Count.Text = "변환 : 0"
         PTime.Text = 0
         ATime.Text = "측정중"
         Chg_Txt.Text = ""
@@ -52,7 +52,7 @@ Class Form1
         Chg_Txt.Text = LG2Len & LG2 & PW & Len(LG1) & LG1 & Pas & EModule.Encode(Org_Txt.Text) '실제 알고리즘 
         NS.Text = "텍스트 암호화 완료"
         NS.Text = "텍스트 작성중"
-        ToolStripStatusLabel2.Text = "변환 : " & Len(Chg_Txt.Text)
+        Chg_Count.Text = "변환 : " & Len(Chg_Txt.Text)
         If ATime.Text = "측정중" Then
             ATime.Text = PTime.Text
         End If
@@ -76,8 +76,8 @@ Class Form1
         Chg_Txt.Text = "" '변환 입력 
         Txt_Pass.Text = "" '비밀번호 입력 
         Txt_RPass.Text = "" '비밀번호 확인 입력 
-        ToolStripStatusLabel1.Text = "원본 : 0" '문자수 표시 
-        ToolStripStatusLabel2.Text = "변환 : 0" '문자수 표시 
+        Org_Count.Text = "원본 : 0" '문자수 표시 
+        Chg_Count.Text = "변환 : 0" '문자수 표시 
         PTime.Text = "0초" '경과 시간 
         ATime.Text = "" '완료 시간  
         NState = 0
@@ -88,8 +88,8 @@ Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.자물쇠
         Opacity = My.Settings.OpacityS
-        ToolStripStatusLabel1.Text = "원본 : 0"
-        ToolStripStatusLabel2.Text = "변환 : 0"
+        Org_Count.Text = "원본 : 0"
+        Chg_Count.Text = "변환 : 0"
         NState = 0 '작업 세팅
         NSOs.Text = My.Computer.Info.OSFullName
         NSMemory.Text = "전체 메모리 : " & CLng(My.Computer.Info.TotalPhysicalMemory) \ 1048576 & " MB"
@@ -110,8 +110,8 @@ Class Form1
         Chg_Txt.Text = ""
         My.Application.DoEvents()
         Org_Txt.Text = My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName)
-        ToolStripStatusLabel1.Text = "원본 : " & Len(Org_Txt.Text)
-        ToolStripStatusLabel2.Text = "변환 : 0"
+        Org_Count.Text = "원본 : " & Len(Org_Txt.Text)
+        Chg_Count.Text = "변환 : 0"
         PTime.Text = "0초"
         ATime.Text = ""
         Txt_Pass.Text = ""
@@ -133,8 +133,8 @@ Class Form1
         FileOpen(FNumb, OpenFileDialog1.FileName, OpenMode.Binary)
         Org_Txt.Text = InputString(FNumb, LOF(FNumb))
         FileClose(FNumb)
-        ToolStripStatusLabel1.Text = "원본 : " & Len(Org_Txt.Text)
-        ToolStripStatusLabel2.Text = "변환 : 0"
+        Org_Count.Text = "원본 : " & Len(Org_Txt.Text)
+        Chg_Count.Text = "변환 : 0"
         PTime.Text = "0초"
         ATime.Text = ""
         Txt_Pass.Text = ""
@@ -196,8 +196,8 @@ Class Form1
         NS.Text = "비밀번호 확인중"  '상태 표시 
         PTime.Text = 0 '경과 시간 
         ATime.Text = 0 '완료 시간  
-        ToolStripStatusLabel1.Text = "원본 : " & Len(Org_Txt.Text) '문자수 표시 
-        ToolStripStatusLabel2.Text = "변환 : 0"
+        Org_Count.Text = "원본 : " & Len(Org_Txt.Text) '문자수 표시 
+        Chg_Count.Text = "변환 : 0"
         PTime.Text = 0 '경과 시간 
         ATime.Text = "측정중" '완료 시간  
         NS.Text = "텍스트 복호화"  '상태 표시 
@@ -208,7 +208,7 @@ Class Form1
         If ATime.Text = "측정중" Then
             ATime.Text = PTime.Text '완료 시간  
         End If
-        ToolStripStatusLabel2.Text = "변환 : " & Len(Chg_Txt.Text)
+        Chg_Count.Text = "변환 : " & Len(Chg_Txt.Text)
         Timer.Enabled = False '타이머 정지 
         Button1.Enabled = True '버튼 활성화 
         Button2.Enabled = True '버튼 활성화 

@@ -54,8 +54,8 @@ Public Class JobTests
         Encrypt(form, "Hello 안녕", "pw")
         ' 01 digits, 8 letters, 02 password letters, 2 digits, 12 digits of password, 6 per ASCII and 8 per Korean letter.
         Assert.Matches("^01802212\d{64}$", form.Chg_Txt.Text)
-        Assert.Equal("원본 : 8", form.ToolStripStatusLabel1.Text)
-        Assert.Equal("변환 : 72", form.ToolStripStatusLabel2.Text)
+        Assert.Equal("원본 : 8", form.Org_Count.Text)
+        Assert.Equal("변환 : 72", form.Chg_Count.Text)
         Assert.Equal(100, form.ProgressBar1.Value)
         Assert.Equal("완료", form.NS.Text)
     End Sub
@@ -79,7 +79,7 @@ Public Class JobTests
         form.Org_Txt.Text = form.Chg_Txt.Text
         form.Button2.PerformClick()
         Assert.Equal("비밀 글 Text 123" & vbLf & "둘째 줄", form.Chg_Txt.Text)
-        Assert.Equal("변환 : 18", form.ToolStripStatusLabel2.Text)
+        Assert.Equal("변환 : 18", form.Chg_Count.Text)
     End Sub
 
     <Fact>
@@ -102,8 +102,8 @@ Public Class JobTests
         Encrypt(form, "text", "pw")
         form.새글ToolStripMenuItem.PerformClick()
         Assert.Equal("", form.Org_Txt.Text & form.Chg_Txt.Text & form.Txt_Pass.Text & form.Txt_RPass.Text)
-        Assert.Equal("원본 : 0", form.ToolStripStatusLabel1.Text)
-        Assert.Equal("변환 : 0", form.ToolStripStatusLabel2.Text)
+        Assert.Equal("원본 : 0", form.Org_Count.Text)
+        Assert.Equal("변환 : 0", form.Chg_Count.Text)
     End Sub
 
     <Fact>
@@ -119,7 +119,7 @@ Public Class JobTests
         form.OpenFileDialog1.FileName = unicode
         Answering(AddressOf form.UnicodeToolStripMenuItem.PerformClick)
         Assert.Equal("한글 유니코드", form.Org_Txt.Text)
-        Assert.Equal("원본 : 7", form.ToolStripStatusLabel1.Text)
+        Assert.Equal("원본 : 7", form.Org_Count.Text)
         ' Cancelling either open keeps the edited text instead of reading the last file again.
         form.Org_Txt.Text = "고친 글"
         For Each open In {form.ANSIToolStripMenuItem, form.UnicodeToolStripMenuItem}
